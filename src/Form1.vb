@@ -1,0 +1,41 @@
+Public Class Form1
+
+    Dim j As Integer
+    Dim rn As Integer
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Dim counter As Integer
+        Dim filled_books As Integer = 0
+        txt_nr_of_filled_books.BackColor = Color.OrangeRed
+        txt_percent_filled.BackColor = Color.OrangeRed
+        ' Repaint now, because the loop blocks the UI thread until it ends.
+        txt_nr_of_filled_books.Refresh()
+        txt_percent_filled.Refresh()
+        Dim filled_books_at_runtime As Integer
+        Dim head_collector_count As Integer = CInt(txt_nr_of_collectors.Text)
+        Dim head_items As Integer = CInt(txt_nr_of_items.Text)
+        Dim head_coupons As Integer = CInt(txt_nr_of_coupons.Text)
+        Dim collect_box As Double
+        Do
+            Dim items(head_items) As Integer
+            For filled_books_at_runtime = 1 To head_coupons
+                ' Rnd() is below 1, so rn runs from 1 to head_items.
+                rn = Int(head_items * Rnd() + 1)
+                items(rn) = items(rn) + 1           ' Mit Array
+            Next filled_books_at_runtime
+            ' Sorting moves slot 0, never drawn and always zero, to the front, so items(1) is the
+            ' smallest count among stickers 1 to n; above zero means the album is complete.
+            Array.Sort(items)
+            If items(1) > 0 Then
+                filled_books = filled_books + 1                             ' Mit Array
+            End If
+            counter = counter + 1
+            txt_nr_of_filled_books.Text = CStr(filled_books)
+            txt_nr_of_filled_books.Refresh()
+            collect_box = (filled_books / head_collector_count) * 100
+            txt_percent_filled.Text = CStr(collect_box)
+            txt_percent_filled.Refresh()
+        Loop Until (counter >= head_collector_count)
+        txt_nr_of_filled_books.BackColor = Color.White
+        txt_percent_filled.BackColor = Color.White
+    End Sub
+End Class
