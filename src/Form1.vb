@@ -5,6 +5,11 @@ Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim counter As Integer
         Dim filled_books As Integer = 0
+        If Not (IsNumeric(txt_nr_of_collectors.Text) AndAlso IsNumeric(txt_nr_of_items.Text) AndAlso IsNumeric(txt_nr_of_coupons.Text)) _
+            OrElse CInt(txt_nr_of_collectors.Text) < 1 OrElse CInt(txt_nr_of_items.Text) < 1 Then
+            MsgBox("Bitte für k, n und m Zahlen eingeben, k und n mindestens 1.")
+            Exit Sub
+        End If
         txt_nr_of_filled_books.BackColor = Color.OrangeRed
         txt_percent_filled.BackColor = Color.OrangeRed
         ' Repaint now, because the loop blocks the UI thread until it ends.

@@ -22,6 +22,23 @@ Public Class Form1Tests
         Return form
     End Function
 
+    ' START with the given fields; returns how many message boxes it showed, closing each.
+    Private Shared Function MessagesOnClick(k As String, n As String, m As String) As Integer
+        Dim shown = 0
+        Using form = New Start().CreatedMainForm(), closer As New Timer With {.Interval = 100}
+            AddHandler closer.Tick, Sub()
+                                        For Each open In Application.OpenForms.Cast(Of Form).Where(Function(f) f IsNot form).ToList()
+                                            shown += 1
+                                            open.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            Click(form, k, n, m)
+            Assert.Equal("", form.txt_nr_of_filled_books.Text)
+        End Using
+        Return shown
+    End Function
+
     <Fact>
     Public Sub StartOpensForm1WithDescriptionAndDefaults()
         Using form = New Start().CreatedMainForm()
@@ -51,5 +68,12 @@ Public Class Form1Tests
             Assert.Equal("0", form.txt_nr_of_filled_books.Text)
             Assert.Equal("0", form.txt_percent_filled.Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub StartAsksForNumbersInsteadOfCrashing()
+        Assert.Equal(1, MessagesOnClick("", "42", "172"))
+        Assert.Equal(1, MessagesOnClick("1000", "0", "172"))
+        Assert.Equal(1, MessagesOnClick("0", "42", "172"))
     End Sub
 End Class
