@@ -15,18 +15,18 @@ Public Class Form1
         ' Repaint now, because the loop blocks the UI thread until it ends.
         txt_nr_of_filled_books.Refresh()
         txt_percent_filled.Refresh()
-        Dim filled_books_at_runtime As Integer
+        Dim coupon As Integer
         Dim head_collector_count As Integer = CInt(txt_nr_of_collectors.Text)
         Dim head_items As Integer = CInt(txt_nr_of_items.Text)
         Dim head_coupons As Integer = CInt(txt_nr_of_coupons.Text)
         Dim collect_box As Double
         Do
             Dim items(head_items) As Integer
-            For filled_books_at_runtime = 1 To head_coupons
+            For coupon = 1 To head_coupons
                 ' Rnd() is below 1, so rn runs from 1 to head_items.
                 rn = Int(head_items * Rnd() + 1)
                 items(rn) = items(rn) + 1           ' Mit Array
-            Next filled_books_at_runtime
+            Next coupon
             ' Sorting moves slot 0, never drawn and always zero, to the front, so items(1) is the
             ' smallest count among stickers 1 to n; above zero means the album is complete.
             Array.Sort(items)
