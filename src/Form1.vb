@@ -16,15 +16,15 @@ Public Class Form1
         txt_nr_of_filled_books.Refresh()
         txt_percent_filled.Refresh()
         Dim coupon As Integer
-        Dim head_collector_count As Integer = CInt(txt_nr_of_collectors.Text)
-        Dim head_items As Integer = CInt(txt_nr_of_items.Text)
-        Dim head_coupons As Integer = CInt(txt_nr_of_coupons.Text)
+        Dim nr_of_collectors As Integer = CInt(txt_nr_of_collectors.Text)
+        Dim nr_of_items As Integer = CInt(txt_nr_of_items.Text)
+        Dim nr_of_coupons As Integer = CInt(txt_nr_of_coupons.Text)
         Dim collect_box As Double
         Do
-            Dim items(head_items) As Integer
-            For coupon = 1 To head_coupons
-                ' Rnd() is below 1, so rn runs from 1 to head_items.
-                rn = Int(head_items * Rnd() + 1)
+            Dim items(nr_of_items) As Integer
+            For coupon = 1 To nr_of_coupons
+                ' Rnd() is below 1, so rn runs from 1 to nr_of_items.
+                rn = Int(nr_of_items * Rnd() + 1)
                 items(rn) = items(rn) + 1           ' Mit Array
             Next coupon
             ' Sorting moves slot 0, never drawn and always zero, to the front, so items(1) is the
@@ -36,10 +36,10 @@ Public Class Form1
             counter = counter + 1
             txt_nr_of_filled_books.Text = CStr(filled_books)
             txt_nr_of_filled_books.Refresh()
-            collect_box = (filled_books / head_collector_count) * 100
+            collect_box = (filled_books / nr_of_collectors) * 100
             txt_percent_filled.Text = CStr(collect_box)
             txt_percent_filled.Refresh()
-        Loop Until (counter >= head_collector_count)
+        Loop Until (counter >= nr_of_collectors)
         txt_nr_of_filled_books.BackColor = Color.White
         txt_percent_filled.BackColor = Color.White
     End Sub
