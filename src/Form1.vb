@@ -19,7 +19,7 @@ Public Class Form1
         Dim nr_of_collectors As Integer = CInt(txt_nr_of_collectors.Text)
         Dim nr_of_items As Integer = CInt(txt_nr_of_items.Text)
         Dim nr_of_coupons As Integer = CInt(txt_nr_of_coupons.Text)
-        Dim collect_box As Double
+        Dim percent_filled As Double
         Do
             Dim items(nr_of_items) As Integer
             For coupon = 1 To nr_of_coupons
@@ -36,8 +36,8 @@ Public Class Form1
             counter = counter + 1
             txt_nr_of_filled_books.Text = CStr(filled_books)
             txt_nr_of_filled_books.Refresh()
-            collect_box = (filled_books / nr_of_collectors) * 100
-            txt_percent_filled.Text = CStr(collect_box)
+            percent_filled = (filled_books / nr_of_collectors) * 100
+            txt_percent_filled.Text = CStr(percent_filled)
             txt_percent_filled.Refresh()
         Loop Until (counter >= nr_of_collectors)
         txt_nr_of_filled_books.BackColor = Color.White
